@@ -1,0 +1,97 @@
+Imports System.Text.RegularExpressions
+Imports Star_Army_Item_generator
+
+Public Class GeneratorTests
+    Private Shared ReadOnly Written As New Regex("^(.+) \((.+), TC: (\d+)-(\d+), IC: (\d+)-(\d+)-(\d+)\)$")
+
+    Private Shared Function Generate(form As Form, count As String, name As String) As String
+        CType(form.Controls("ChoiceList"), ListBox).SelectedItem = "Harbor"
+        Type(form, "Ibox", count, "Output1", name)
+        Return Click(form, "OKButton")
+    End Function
+
+    <Fact>
+    Public Sub StartListsEveryChoice()
+        Using form = Open(Of Form1)()
+            Dim list = CType(form.Controls("ChoiceList"), ListBox)
+            Assert.Equal(File.ReadAllLines(Path.Combine("SampleData", "master.txt")), list.Items.Cast(Of String)())
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub GenerateWritesEachItemWithItsCodes()
+        Dim output = Path.Combine("SampleData", "Output", "TestGenerate.txt")
+        Using form = Open(Of Form1)()
+            Try
+                Assert.Equal("", Generate(form, "3", "TestGenerate"))
+                Dim lines = File.ReadAllLines(output)
+                Assert.Equal(3, lines.Length)
+                Assert.Equal(lines(2), form.Controls("Paste1").Text)
+                Dim races = File.ReadAllLines(Path.Combine("SampleData", "Place", "Harbor.txt"))
+                For c = 1 To 3
+                    Dim g = Written.Match(lines(c - 1)).Groups
+                    Dim t1 = CInt(g(3).Value), t2 = CInt(g(4).Value)
+                    Dim race = races(t1 + t2 - CInt(g(7).Value))
+                    Dim items = File.ReadAllLines(Path.Combine("SampleData", "Race", race & ".txt"))
+                    Assert.Equal("Harbor", g(2).Value)
+                    Assert.Equal(items((CInt(g(5).Value) - 57) \ t1), g(1).Value)
+                    Assert.Equal(t2 * c + 57, CInt(g(6).Value))
+                Next
+                Assert.Equal(Written.Match(lines(2)).Groups(1).Value, form.Controls("ItemBox").Text)
+            Finally
+                File.Delete(output)
+            End Try
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub GenerateChecksCountAndChoice()
+        Dim output = Path.Combine("SampleData", "Output", "TestChecks.txt")
+        Using form = Open(Of Form1)()
+            Assert.Equal("Please Select an Integer for Item Count", Generate(form, "x", "TestChecks"))
+            CType(form.Controls("ChoiceList"), ListBox).SelectedIndex = -1
+            Type(form, "Ibox", "2")
+            Assert.Equal("Please Select a Choice", Click(form, "OKButton"))
+            Assert.False(File.Exists(output))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ClearEmptiesItemBox()
+        Dim output = Path.Combine("SampleData", "Output", "TestClear.txt")
+        Using form = Open(Of Form1)()
+            Try
+                Generate(form, "1", "TestClear")
+                Click(form, "ClearButton")
+                Assert.Equal("", form.Controls("ItemBox").Text)
+            Finally
+                File.Delete(output)
+            End Try
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub AboutShowsCopyright()
+        Using form = Open(Of Form1)()
+            Assert.Contains("copyright 2000-2006", Click(form, "AboutButton"))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub WrittenLineDecodesToSameItemAndUses()
+        Dim output = Path.Combine("SampleData", "Output", "TestBoth.txt")
+        Using form = Open(Of Form1)(), decoder = Open(Of Star_Army_Item_Decoder.Form1)()
+            Try
+                Generate(form, "2", "TestBoth")
+                Dim g = Written.Match(File.ReadAllLines(output)(1)).Groups
+                Type(decoder, "TCBox1", g(3).Value, "TCBox2", g(4).Value, "ICBox1", g(5).Value, "ICBox2", g(6).Value, "ICBox3", g(7).Value)
+                CType(decoder.Controls("ChoiceList"), ListBox).SelectedItem = g(2).Value
+                Click(decoder, "OkButton")
+                Assert.Equal(g(1).Value, decoder.Controls("ItemBox").Text)
+                Assert.Equal("2", decoder.Controls("UsesBox").Text)
+            Finally
+                File.Delete(output)
+            End Try
+        End Using
+    End Sub
+End Class
