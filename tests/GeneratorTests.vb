@@ -58,15 +58,10 @@ Public Class GeneratorTests
 
     <Fact>
     Public Sub ClearEmptiesItemBox()
-        Dim output = Path.Combine("SampleData", "Output", "TestClear.txt")
         Using form = Open(Of Form1)()
-            Try
-                Generate(form, "1", "TestClear")
-                Click(form, "ClearButton")
-                Assert.Equal("", form.Controls("ItemBox").Text)
-            Finally
-                File.Delete(output)
-            End Try
+            Type(form, "ItemBox", "Rope")
+            Click(form, "ClearButton")
+            Assert.Equal("", form.Controls("ItemBox").Text)
         End Using
     End Sub
 
