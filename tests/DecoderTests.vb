@@ -8,8 +8,7 @@ Public Class DecoderTests
     <Fact>
     Public Sub StartListsEveryChoice()
         Using form = Open(Of Form1)()
-            Dim list = CType(form.Controls("ChoiceList"), ListBox)
-            Assert.Equal(File.ReadAllLines(Path.Combine("SampleData", "master.txt")), list.Items.Cast(Of String)())
+            Assert.Equal(File.ReadAllLines(Path.Combine("SampleData", "master.txt")), Choices(form).Items.Cast(Of String)())
         End Using
     End Sub
 
@@ -17,7 +16,7 @@ Public Class DecoderTests
     Public Sub DecodeGivesItemAndUses()
         Using form = Open(Of Form1)()
             Type(form, Codes)
-            CType(form.Controls("ChoiceList"), ListBox).SelectedItem = "Mountain"
+            Choices(form).SelectedItem = "Mountain"
             Assert.Equal("", Click(form, "OkButton"))
             Assert.Equal("Hook", form.Controls("ItemBox").Text)
             Assert.Equal("4", form.Controls("UsesBox").Text)
@@ -47,7 +46,7 @@ Public Class DecoderTests
     <Fact>
     Public Sub ClearEmptiesBoxesAndKeepsChoice()
         Using form = Open(Of Form1)()
-            Dim list = CType(form.Controls("ChoiceList"), ListBox)
+            Dim list = Choices(form)
             list.SelectedIndex = 1
             Type(form, Codes)
             Click(form, "OkButton")

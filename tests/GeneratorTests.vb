@@ -5,7 +5,7 @@ Public Class GeneratorTests
     Private Shared ReadOnly Written As New Regex("^(.+) \((.+), TC: (\d+)-(\d+), IC: (\d+)-(\d+)-(\d+)\)$")
 
     Private Shared Function Generate(form As Form, count As String, name As String) As String
-        CType(form.Controls("ChoiceList"), ListBox).SelectedItem = "Harbor"
+        Choices(form).SelectedItem = "Harbor"
         Type(form, "Ibox", count, "Output1", name)
         Return Click(form, "OKButton")
     End Function
@@ -13,8 +13,7 @@ Public Class GeneratorTests
     <Fact>
     Public Sub StartListsEveryChoice()
         Using form = Open(Of Form1)()
-            Dim list = CType(form.Controls("ChoiceList"), ListBox)
-            Assert.Equal(File.ReadAllLines(Path.Combine("SampleData", "master.txt")), list.Items.Cast(Of String)())
+            Assert.Equal(File.ReadAllLines(Path.Combine("SampleData", "master.txt")), Choices(form).Items.Cast(Of String)())
         End Using
     End Sub
 
@@ -49,7 +48,7 @@ Public Class GeneratorTests
         Dim output = Path.Combine("SampleData", "Output", "TestChecks.txt")
         Using form = Open(Of Form1)()
             Assert.Equal("Please Select an Integer for Item Count", Generate(form, "x", "TestChecks"))
-            CType(form.Controls("ChoiceList"), ListBox).SelectedIndex = -1
+            Choices(form).SelectedIndex = -1
             Type(form, "Ibox", "2")
             Assert.Equal("Please Select a Choice", Click(form, "OKButton"))
             Assert.False(File.Exists(output))
@@ -80,7 +79,7 @@ Public Class GeneratorTests
                 Generate(form, "2", "TestBoth")
                 Dim g = Written.Match(File.ReadAllLines(output)(1)).Groups
                 Type(decoder, "TCBox1", g(3).Value, "TCBox2", g(4).Value, "ICBox1", g(5).Value, "ICBox2", g(6).Value, "ICBox3", g(7).Value)
-                CType(decoder.Controls("ChoiceList"), ListBox).SelectedItem = g(2).Value
+                Choices(decoder).SelectedItem = g(2).Value
                 Click(decoder, "OkButton")
                 Assert.Equal(g(1).Value, decoder.Controls("ItemBox").Text)
                 Assert.Equal("2", decoder.Controls("UsesBox").Text)

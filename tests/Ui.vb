@@ -29,6 +29,10 @@ Module Ui
         Return text
     End Function
 
+    Function Choices(form As Form) As ListBox
+        Return CType(form.Controls("ChoiceList"), ListBox)
+    End Function
+
     Sub Type(form As Form, ParamArray boxesAndTexts() As String)
         For i = 0 To boxesAndTexts.Length - 1 Step 2
             form.Controls(boxesAndTexts(i)).Text = boxesAndTexts(i + 1)
