@@ -40,6 +40,14 @@ Public Class DecoderTests
             Assert.Equal("Please Select a Choice", Click(form, "OkButton"))
             Assert.Equal("4", form.Controls("UsesBox").Text)
             Assert.Equal("", form.Controls("ItemBox").Text)
+            ' Mountain has 2 races and Fishers 3 items: IC3=28 gives race 2 and IC1=47 item -1.
+            Choices(form).SelectedItem = "Mountain"
+            For Each bad In {({"ICBox3", "28"}), ({"ICBox1", "47"})}
+                Type(form, Codes)
+                Type(form, bad)
+                Assert.Equal("Item Codes do not match the Choice", Click(form, "OkButton"))
+                Assert.Equal("", form.Controls("ItemBox").Text)
+            Next
         End Using
     End Sub
 

@@ -20,6 +20,7 @@ Public Class GeneratorTests
     <Fact>
     Public Sub GenerateWritesEachItemWithItsCodes()
         Dim output = Path.Combine("SampleData", "Output", "TestGenerate.txt")
+        Dim longPlace = Path.Combine("SampleData", "Place", "TestLong.txt")
         Using form = Open(Of Form1)()
             Try
                 Assert.Equal("", Generate(form, "3", "TestGenerate"))
@@ -37,8 +38,16 @@ Public Class GeneratorTests
                     Assert.Equal(t2 * c + 57, CInt(g(6).Value))
                 Next
                 Assert.Equal(Written.Match(lines(2)).Groups(1).Value, form.Controls("ItemBox").Text)
+                ' Only the first 13 races of a longer place file are kept; the 14th has no race file.
+                File.WriteAllLines(longPlace, Enumerable.Repeat("Fishers", 13).Concat({"Nobody"}))
+                Choices(form).Items.Add("TestLong")
+                Choices(form).SelectedItem = "TestLong"
+                Type(form, "Ibox", "30")
+                Assert.Equal("", Click(form, "OKButton"))
+                Assert.Equal(30, File.ReadAllLines(output).Length)
             Finally
                 File.Delete(output)
+                File.Delete(longPlace)
             End Try
         End Using
     End Sub

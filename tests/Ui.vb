@@ -24,8 +24,11 @@ Module Ui
                 Next
             End Sub
         timer.Start()
-        CType(form.Controls(button), Button).PerformClick()
-        timer.Dispose()
+        Try
+            CType(form.Controls(button), Button).PerformClick()
+        Finally
+            timer.Dispose()
+        End Try
         Return text
     End Function
 

@@ -126,19 +126,19 @@ Public Class Form1
             MessageBox.Show("All Typecode inputs must be in the range of 1 to 99", "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
             TCBox1.Focus()
         Else
-            If IsNumeric(ICBox1.Text) = False Then
+            If IsNumeric(ICBox1.Text) = False OrElse Math.Abs(CDbl(ICBox1.Text)) > Integer.MaxValue Then
 
             Else
                 Item1 = ICBox1.Text
                 itru = itru + 1
             End If
-            If IsNumeric(ICBox2.Text) = False Then
+            If IsNumeric(ICBox2.Text) = False OrElse Math.Abs(CDbl(ICBox2.Text)) > Integer.MaxValue Then
 
             Else
                 Item2 = ICBox2.Text
                 itru = itru + 1
             End If
-            If IsNumeric(ICBox3.Text) = False Then
+            If IsNumeric(ICBox3.Text) = False OrElse Math.Abs(CDbl(ICBox3.Text)) > Integer.MaxValue Then
 
             Else
                 Item3 = ICBox3.Text
@@ -187,6 +187,12 @@ Public Class Form1
 
                     RaceRead.Close()
 
+                    ' Var must pick a line of the place file.
+                    If Var < 0 OrElse Var >= y Then
+                        MessageBox.Show("Item Codes do not match the Choice", "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                        TCBox1.Focus()
+                        Exit Sub
+                    End If
                     Race = Place(Var)
 
                     ItemRead = File.OpenText(Dir & "\Race\" & Race & ".txt")
@@ -209,8 +215,12 @@ Public Class Form1
                     End While
 
                     ItemRead.Close()
-                    ' Item must lie from 0 to the line count; an index equal to the count hits the
-                    ' spare slot and shows a blank item.
+                    ' Item must pick a line of the race file, not the spare slot after it.
+                    If Item < 0 OrElse Item >= z Then
+                        MessageBox.Show("Item Codes do not match the Choice", "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                        TCBox1.Focus()
+                        Exit Sub
+                    End If
                     Fin = ItemArray(Item)
                     ItemBox.Text = Fin
                 End If

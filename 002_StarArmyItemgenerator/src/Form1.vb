@@ -40,7 +40,7 @@ Public Class Form1
     Dim ItemRead As System.IO.StreamReader
     Dim MasterRead As System.IO.StreamReader
     Dim randomtrip As New System.Random()
-    Dim randomgen As New System.Random()
+    Dim randomgen As New System.Random(randomtrip.Next())
     Dim randomgen2 As New System.Random()
     Dim Log As Integer
     Dim Logref As Integer
@@ -69,8 +69,8 @@ Public Class Form1
         x = 0
         ' Reads the list of Races
         Do While MasterRead.Peek <> -1
-            ' Masterlist has 101 slots, so master.txt can hold at most 101 lines before this
-            ' throws.
+            ' Masterlist starts with 101 slots and grows when master.txt holds more lines.
+            If x > UBound(Masterlist) Then ReDim Preserve Masterlist(x)
             Masterlist(x) = MasterRead.ReadLine
             ChoiceList.Items.Add(Masterlist(x))
             x = x + 1
@@ -96,8 +96,8 @@ Public Class Form1
     End Sub
 
     Private Sub OKButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OKButton.Click
-        'Checks if The count on Items IS a int if not bad 
-        If IsNumeric(Ibox.Text) Then
+        'Checks if The count on Items IS a int from 0 up if not bad 
+        If IsNumeric(Ibox.Text) AndAlso CDbl(Ibox.Text) >= 0 AndAlso CDbl(Ibox.Text) <= Integer.MaxValue Then
             ' Then it does the giving of items
             Log = CInt(Ibox.Text)
             Logref = 0
@@ -123,10 +123,10 @@ Public Class Form1
                 Type2 = randomtrip.Next(1, 100)
                 'Sets where place.txt is
                 RaceRead = System.IO.File.OpenText(Dir & "\Place\" & Choice & ".txt")
-                ' The place file is counted first, then read again into Racelist, which has 13
-                ' slots.
+                ' The place file is counted first, up to the 13 slots of Racelist, then read again
+                ' into Racelist.
                 y1 = 0
-                Do While RaceRead.Peek <> -1
+                Do While RaceRead.Peek <> -1 AndAlso y1 < Racelist.Length
                     monkey = RaceRead.ReadLine
                     y1 = y1 + 1
                 Loop
@@ -145,7 +145,7 @@ Public Class Form1
                 Race = Racelist(Var)
                 ItemRead = System.IO.File.OpenText(Dir & "\Race\" & Race & ".txt")
                 z1 = 0
-                Do While ItemRead.Peek <> -1
+                Do While ItemRead.Peek <> -1 AndAlso z1 < Itemlist.Length
                     monkey = ItemRead.ReadLine
                     z1 = z1 + 1
                 Loop
@@ -155,7 +155,7 @@ Public Class Form1
                 Item = randomgen.Next(0, z1)
                 ItemRead = System.IO.File.OpenText(Dir & "\Race\" & Race & ".txt")
                 z2 = 0
-                ' Itemlist has 100 slots, so a race file can hold at most 100 lines.
+                ' Itemlist has 100 slots, so only the first 100 lines of a race file are counted.
                 Do Until z2 = z1
                     Itemlist(z2) = ItemRead.ReadLine
                     z2 = z2 + 1
