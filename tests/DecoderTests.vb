@@ -1,16 +1,11 @@
 Imports Star_Army_Item_Decoder
 
 Public Class DecoderTests
+    Inherits FormTests(Of Form1)
+
     ' Mountain's races are Miners, Fishers: race 1 is Fishers, whose item 1 is Hook.
     ' T1=10, T2=20, I=1, C=4, V=1 give IC1=10*1+57=67, IC2=20*4+57=137, IC3=10+20-1=29.
     Private ReadOnly Codes() As String = {"TCBox1", "10", "TCBox2", "20", "ICBox1", "67", "ICBox2", "137", "ICBox3", "29"}
-
-    <Fact>
-    Public Sub StartListsEveryChoice()
-        Using form = Open(Of Form1)()
-            Assert.Equal(File.ReadAllLines(Path.Combine("SampleData", "master.txt")), Choices(form).Items.Cast(Of String)())
-        End Using
-    End Sub
 
     <Fact>
     Public Sub DecodeGivesItemAndUses()
@@ -63,13 +58,6 @@ Public Class DecoderTests
                 Assert.Equal("", form.Controls(box).Text)
             Next
             Assert.Equal(1, list.SelectedIndex)
-        End Using
-    End Sub
-
-    <Fact>
-    Public Sub AboutShowsCopyright()
-        Using form = Open(Of Form1)()
-            Assert.Contains("copyright 2000-2006", Click(form, "AboutButton"))
         End Using
     End Sub
 End Class

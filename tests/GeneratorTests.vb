@@ -2,20 +2,15 @@ Imports System.Text.RegularExpressions
 Imports Star_Army_Item_generator
 
 Public Class GeneratorTests
+    Inherits FormTests(Of Form1)
+
     Private Shared ReadOnly Written As New Regex("^(.+) \((.+), TC: (\d+)-(\d+), IC: (\d+)-(\d+)-(\d+)\)$")
 
-    Private Shared Function Generate(form As Form, count As String, name As String) As String
-        Choices(form).SelectedItem = "Harbor"
+    Private Shared Function Generate(form As Form, count As String, name As String, Optional choice As String = "Harbor") As String
+        Choices(form).SelectedItem = choice
         Type(form, "Ibox", count, "Output1", name)
         Return Click(form, "OKButton")
     End Function
-
-    <Fact>
-    Public Sub StartListsEveryChoice()
-        Using form = Open(Of Form1)()
-            Assert.Equal(File.ReadAllLines(Path.Combine("SampleData", "master.txt")), Choices(form).Items.Cast(Of String)())
-        End Using
-    End Sub
 
     <Fact>
     Public Sub GenerateWritesEachItemWithItsCodes()
@@ -41,9 +36,7 @@ Public Class GeneratorTests
                 ' Only the first 13 races of a longer place file are kept; the 14th has no race file.
                 File.WriteAllLines(longPlace, Enumerable.Repeat("Fishers", 13).Concat({"Nobody"}))
                 Choices(form).Items.Add("TestLong")
-                Choices(form).SelectedItem = "TestLong"
-                Type(form, "Ibox", "30")
-                Assert.Equal("", Click(form, "OKButton"))
+                Assert.Equal("", Generate(form, "30", "TestGenerate", "TestLong"))
                 Assert.Equal(30, File.ReadAllLines(output).Length)
             Finally
                 File.Delete(output)
@@ -70,13 +63,6 @@ Public Class GeneratorTests
             Type(form, "ItemBox", "Rope")
             Click(form, "ClearButton")
             Assert.Equal("", form.Controls("ItemBox").Text)
-        End Using
-    End Sub
-
-    <Fact>
-    Public Sub AboutShowsCopyright()
-        Using form = Open(Of Form1)()
-            Assert.Contains("copyright 2000-2006", Click(form, "AboutButton"))
         End Using
     End Sub
 
