@@ -14,7 +14,7 @@ Public Class Form1
     End Sub
 
     Dim Cntr As Integer
-    Dim monkey As String
+    Dim CountedLine As String
     Dim Choice As String
     Dim Offs As Integer
     Dim Item As Integer
@@ -60,7 +60,7 @@ Public Class Form1
         x = 0
 
         While (MasterRead.Peek <> -1) 'Loop until the end of the file
-            monkey = MasterRead.ReadLine
+            CountedLine = MasterRead.ReadLine
             x = x + 1
         End While
 
@@ -169,7 +169,7 @@ Public Class Form1
                     y = 0
 
                     While (RaceRead.Peek <> -1) 'Loop until the end of the file
-                        monkey = RaceRead.ReadLine
+                        CountedLine = RaceRead.ReadLine
                         y = y + 1
                     End While
 
@@ -199,7 +199,7 @@ Public Class Form1
                     z = 0
 
                     While (ItemRead.Peek <> -1) 'Loop until the end of the file
-                        monkey = ItemRead.ReadLine
+                        CountedLine = ItemRead.ReadLine
                         z = z + 1
                     End While
 

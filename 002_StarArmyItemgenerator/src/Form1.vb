@@ -13,7 +13,7 @@ Public Class Form1
     'Global Vars
     Dim Cntr As Integer
     Dim Choice As String
-    Dim monkey As String
+    Dim CountedLine As String
     Dim Offs As Integer
     Dim Item As Integer
     Dim Item1 As Integer
@@ -127,7 +127,7 @@ Public Class Form1
                 ' into Racelist.
                 y1 = 0
                 Do While RaceRead.Peek <> -1 AndAlso y1 < Racelist.Length
-                    monkey = RaceRead.ReadLine
+                    CountedLine = RaceRead.ReadLine
                     y1 = y1 + 1
                 Loop
                 RaceRead.Close()
@@ -146,7 +146,7 @@ Public Class Form1
                 ItemRead = System.IO.File.OpenText(Dir & "\Race\" & Race & ".txt")
                 z1 = 0
                 Do While ItemRead.Peek <> -1 AndAlso z1 < Itemlist.Length
-                    monkey = ItemRead.ReadLine
+                    CountedLine = ItemRead.ReadLine
                     z1 = z1 + 1
                 Loop
                 ItemRead.Close()
