@@ -25,7 +25,7 @@ Public Class Form1
     Dim Type2 As Integer
     Dim Var As Integer
     Dim Fin As String
-    Dim tru As Integer
+    Dim ValidTypeCodes As Integer
     Dim w As Integer
     Dim x As Integer
     Dim x2 As Integer
@@ -42,7 +42,7 @@ Public Class Form1
 
     Dim randomgen As New Random()
     Dim randomgen2 As New Random()
-    Dim itru As Integer
+    Dim ValidItemCodes As Integer
 
     Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         DirRead = File.OpenText("directory.txt")
@@ -103,13 +103,13 @@ Public Class Form1
     End Sub
 
     Private Sub OkButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OkButton.Click
-        tru = 0
-        itru = 0
+        ValidTypeCodes = 0
+        ValidItemCodes = 0
         If IsNumeric(TCBox1.Text) = False Then
 
         ElseIf TCBox1.Text > 0 AndAlso TCBox1.Text < 100 Then
             Type1 = TCBox1.Text
-            tru = tru + 1
+            ValidTypeCodes = ValidTypeCodes + 1
         Else
 
         End If
@@ -117,12 +117,12 @@ Public Class Form1
 
         ElseIf TCBox2.Text > 0 AndAlso TCBox2.Text < 100 Then
             Type2 = TCBox2.Text
-            tru = tru + 1
+            ValidTypeCodes = ValidTypeCodes + 1
         Else
 
         End If
 
-        If tru <> 2 Then
+        If ValidTypeCodes <> 2 Then
             MessageBox.Show("All Typecode inputs must be in the range of 1 to 99", "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
             TCBox1.Focus()
         Else
@@ -130,21 +130,21 @@ Public Class Form1
 
             Else
                 Item1 = ICBox1.Text
-                itru = itru + 1
+                ValidItemCodes = ValidItemCodes + 1
             End If
             If IsNumeric(ICBox2.Text) = False OrElse Math.Abs(CDbl(ICBox2.Text)) > Integer.MaxValue Then
 
             Else
                 Item2 = ICBox2.Text
-                itru = itru + 1
+                ValidItemCodes = ValidItemCodes + 1
             End If
             If IsNumeric(ICBox3.Text) = False OrElse Math.Abs(CDbl(ICBox3.Text)) > Integer.MaxValue Then
 
             Else
                 Item3 = ICBox3.Text
-                itru = itru + 1
+                ValidItemCodes = ValidItemCodes + 1
             End If
-            If itru <> 3 Then
+            If ValidItemCodes <> 3 Then
                 MessageBox.Show("All Item Codes must be Numbers", "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
                 TCBox1.Focus()
             Else
