@@ -46,9 +46,7 @@ Public Class Form1
     Dim Logref As Integer
     Dim Writeref As Integer
     Dim Logwrite As System.IO.StreamWriter
-    Dim Choice2 As String
     Dim OutDir As String
-    Dim scratch As String
 
 
 
@@ -104,8 +102,7 @@ Public Class Form1
             Writeref = 0
             ' Loglist gets Log + 1 slots; the last one is never filled or written.
             Dim Loglist(Log) As String
-            Choice2 = Output1.Text
-            OutDir = Dir & "\Output\" & Choice2 & ".txt"
+            OutDir = Dir & "\Output\" & Output1.Text & ".txt"
             Choice = ChoiceList.SelectedItem
             ' An unselected list gives Nothing, which VB treats as equal to "", so this catches no
             ' selection too.
@@ -171,9 +168,8 @@ Public Class Form1
                 Item3 = (Type1 + Type2) - Var
                 'Assigns everything to the correct places
                 Fin = Itemlist(Item)
-                Paste = Fin & " (" & Choice & ", TC: " & Convert.ToString(Type1) & "-" & _
-                Convert.ToString(Type2) & ", IC: " & Convert.ToString(Item1) & "-" & _
-                Convert.ToString(Item2) & "-" & Convert.ToString(Item3) & ")"
+                Paste = Fin & " (" & Choice & ", TC: " & Type1 & "-" & Type2 & ", IC: " & Item1 & "-" & _
+                Item2 & "-" & Item3 & ")"
                 ' After the loop only the last item stays shown.
                 ItemBox.Text = Fin
                 'The Item Box is shown to have only the Item 
@@ -189,8 +185,7 @@ Public Class Form1
             Logwrite = System.IO.File.CreateText(OutDir)
             Writeref = 0
             While (Writeref <> Log)
-                scratch = Loglist(Writeref)
-                Logwrite.WriteLine(scratch)
+                Logwrite.WriteLine(Loglist(Writeref))
                 Writeref = Writeref + 1
             End While
             Logwrite.Close()
